@@ -10,7 +10,6 @@ Public Class ControlloIN
 
         Set(ByVal Value As String)
             Label1.Text = Value
-            Label1.Text = Value
         End Set
     End Property
 
