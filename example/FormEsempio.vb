@@ -25,10 +25,10 @@ Public Class FormEsempio
     Private Sub IN1_EventoLEDpremuto(ByVal sender As Object) Handles IN1.EventoLEDpremuto
         Scrivi("EventoLEDpremuto", sender)
     End Sub
-    Private Sub IN1_EventoControlloIN(ByVal sender As Object) Handles IN1.EventoControlloIN
+    Private Sub Controllo_EventoControlloIN(ByVal sender As Object) Handles IN1.EventoControlloIN, P1.EventoControlloIN
         Scrivi("EventoControlloIN", sender)
     End Sub
-    Private Sub IN1_EventoControlloOUT(ByVal sender As Object) Handles IN1.EventoControlloOUT
+    Private Sub Controllo_EventoControlloOUT(ByVal sender As Object) Handles IN1.EventoControlloOUT, P1.EventoControlloOUT
         Scrivi("EventoControlloOUT", sender)
     End Sub
 
@@ -41,11 +41,5 @@ Public Class FormEsempio
 
     Private Sub P1_EventoPulsantePremuto(ByVal sender As Object) Handles P1.EventoPulsantePremuto
         Scrivi("EventoPulsantePremuto", sender)
-    End Sub
-    Private Sub P1_EventoControlloIN(ByVal sender As Object) Handles P1.EventoControlloIN
-        Scrivi("EventoControlloIN", sender)
-    End Sub
-    Private Sub P1_EventoControlloOUT(ByVal sender As Object) Handles P1.EventoControlloOUT
-        Scrivi("EventoControlloOUT", sender)
     End Sub
 End Class
